@@ -1,0 +1,3 @@
+Public Class Debug
+
+End Class

@@ -1,0 +1,17 @@
+Module Variables
+
+    Public NbFtp As Integer
+    ''' <summary>
+    ''' Declared without bounds, these arrays stay Nothing until a ReDim sizes them.
+    ''' </summary>
+    Public FtpNom() As String
+    Public FtpActif() As String
+    Public FtpAdresse() As String
+    Public FtpUser() As String
+    Public FtpPass() As String
+    Public FtpDossier() As String
+    Public DossierLocal() As String
+    Public ImageLocale() As String
+    Public LastImage() As String
+    Public Tansparence As Integer
+End Module

@@ -1,0 +1,3 @@
+Public Class BigImage
+
+End Class

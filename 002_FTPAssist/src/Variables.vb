@@ -1,0 +1,25 @@
+''' <summary>
+''' Shared state. The per-server arrays are indexed 1 to NbFtp, and slot 0 is unused.
+''' </summary>
+Module Variables
+
+    Public NbFtp As Integer
+
+    Public FtpNom() As String
+    Public FtpActif() As String
+    Public FtpAdresse() As String
+    Public FtpUser() As String
+    Public FtpPass() As String
+    Public FtpDossier() As String
+
+    Public DossierLocal() As String
+    Public ImageLocale() As String
+    Public LastImage() As String
+
+    Public Tansparence As Integer
+
+    Public nomimagezoom As System.Drawing.Image
+
+    Public DemarrageFtp As Boolean
+
+End Module
