@@ -1,15 +1,9 @@
-Public Class FTPAssist
-    Public Sub FtpUpload(serveur As String, login As String, passw As String, Fichier As String, fichierSource As String)
 
-    End Sub
-    Public Sub SaveXml()
-
-    End Sub
-    Public Sub Initialise()
-
-    End Sub
+Partial Public Class FTPAssist
     Public Sub Initialise(picFtp1 As PictureBox)
-
+        ' The box's server is its place among PicFtp1 to PicFtp4, and ImageLocale(1) to (4) hold their images.
+        Dim n As Integer = Array.IndexOf({Me.PicFtp1, PicFtp2, PicFtp3, PicFtp4}, picFtp1) + 1
+        If ImageLocale(n) <> "" Then picFtp1.Image = Image.FromFile(ImageLocale(n))
     End Sub
 
 

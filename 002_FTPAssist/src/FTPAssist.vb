@@ -45,7 +45,8 @@ Public Class FTPAssist
     ''' the file, because an absent key gives Nothing and setting Value on it throws.
     ''' </summary>
     Public Sub SaveXml()
-        Dim appSettings As AppSettingsSection = CType(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).GetSection("appSettings"), AppSettingsSection)
+        Dim config = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
+        Dim appSettings As AppSettingsSection = CType(config.GetSection("appSettings"), AppSettingsSection)
 
         'Personnalisation
         appSettings.Settings("AppTransparence").Value = Tansparence
@@ -107,7 +108,7 @@ Public Class FTPAssist
         End If
 
         ' Modified mode writes only the values that changed.
-        ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).Save(ConfigurationSaveMode.Modified)
+        config.Save(ConfigurationSaveMode.Modified)
 
     End Sub
 
@@ -132,7 +133,7 @@ Public Class FTPAssist
         ImageLocale(6) = CStr(reader.GetValue("AppBlason", GetType(String)))
 
         ReDim LastImage(12)
-        LastImage(0) = CStr(reader.GetValue("AppDerniereImage", GetType(String)))
+        ImageLocale(7) = CStr(reader.GetValue("AppDerniereImage", GetType(String)))
 
         'Configuration
         NbFtp = CInt(reader.GetValue("AppNBFTP", GetType(String)))
@@ -185,5 +186,105 @@ Public Class FTPAssist
         End If
 
     End Sub
+
+    Private Sub FTPAssist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Initialise()
+        Opacity = 1 - Tansparence / 100
+        AfficheReglages()
+    End Sub
+
+    Private Function CasesFtp() As CheckBox()
+        Return {CkFtp1, CkFtp2, CkFtp3, CkFtp4}
+    End Function
+
+    ''' <summary>
+    ''' Shows the servers (names, ticks, up to NbFtp), the background and the server images.
+    ''' </summary>
+    Public Sub AfficheReglages()
+        For n As Integer = 1 To 4
+            CasesFtp(n - 1).Text = FtpNom(n)
+            CasesFtp(n - 1).Checked = (FtpActif(n) = "True")
+            CasesFtp(n - 1).Visible = n <= NbFtp
+        Next
+        If ImageLocale(0) <> "" Then BackgroundImage = Image.FromFile(ImageLocale(0))
+        Initialise(PicFtp1)
+        Initialise(PicFtp2)
+        Initialise(PicFtp3)
+        Initialise(PicFtp4)
+    End Sub
+
+    Private Sub CkFtp_CheckedChanged(sender As Object, e As EventArgs) Handles CkFtp1.CheckedChanged, CkFtp2.CheckedChanged, CkFtp3.CheckedChanged, CkFtp4.CheckedChanged
+        FtpActif(Array.IndexOf(CasesFtp(), sender) + 1) = sender.Checked.ToString()
+    End Sub
+
+    ''' <summary>
+    ''' Sends the newest file of each ticked server's local folder to that server.
+    ''' </summary>
+    Public Sub EnvoiFtp()
+        LInfo.Text = ""
+        For n As Integer = 1 To NbFtp
+            If Not CasesFtp(n - 1).Checked Then Continue For
+            Dim recent As FileInfo = Nothing
+            For Each f As FileInfo In New DirectoryInfo(DossierLocal(n)).GetFiles()
+                If recent Is Nothing OrElse f.LastWriteTime > recent.LastWriteTime Then recent = f
+            Next
+            If recent Is Nothing Then
+                LInfo.Text &= FtpNom(n) & " : aucun fichier dans " & DossierLocal(n) & vbCrLf
+                Continue For
+            End If
+            Try
+                FtpUpload(FtpAdresse(n), FtpUser(n), Config.UncryptPassw(FtpPass(n)), If(FtpDossier(n) = "", "", FtpDossier(n) & "/") & recent.Name, recent.FullName)
+                ImageLocale(7) = recent.FullName
+                LInfo.Text &= recent.Name & " envoyé sur " & FtpNom(n) & vbCrLf
+            Catch ex As WebException
+                LInfo.Text &= FtpNom(n) & " : " & ex.Message & vbCrLf
+            End Try
+        Next
+    End Sub
+
+    Private Sub BtUpload_Click(sender As Object, e As EventArgs) Handles BtUpload.Click
+        EnvoiFtp()
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        DemarrageFtp = CheckBox1.Checked
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If DemarrageFtp Then EnvoiFtp()
+    End Sub
+
+    Private Sub BtConfig1_Click(sender As Object, e As EventArgs) Handles BtConfig1.Click
+        Config.ShowDialog()
+        AfficheReglages()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Personalisation.ShowDialog()
+        AfficheReglages()
+    End Sub
+
+    Private Sub BoutonTest_Click(sender As Object, e As EventArgs) Handles BoutonTest.Click
+        Debug.ShowDialog()
+    End Sub
+
+    Private Sub PicFtp_Click(sender As Object, e As EventArgs) Handles PicFtp1.Click, PicFtp2.Click, PicFtp3.Click, PicFtp4.Click
+        If sender.Image Is Nothing Then Return
+        nomimagezoom = sender.Image
+        BigImage.ShowDialog()
+    End Sub
+
+    Private Sub BtSaveXml_Click(sender As Object, e As EventArgs) Handles BtSaveXml.Click
+        SaveXml()
+    End Sub
+
+    Private Sub BtMinimise_Click(sender As Object, e As EventArgs) Handles BtMinimise.Click
+        WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Close()
+    End Sub
+
 
 End Class

@@ -5,6 +5,9 @@ Module Variables
 
     Public NbFtp As Integer
 
+    ''' <summary>
+    ''' Declared without bounds, these arrays stay Nothing until a ReDim sizes them.
+    ''' </summary>
     Public FtpNom() As String
     Public FtpActif() As String
     Public FtpAdresse() As String

@@ -8,7 +8,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.FTPAssist.Config
+            Me.MainForm = Global.FTPAssist.FTPAssist
         End Sub
     End Class
 End Namespace

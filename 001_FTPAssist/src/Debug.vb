@@ -1,3 +1,0 @@
-Public Class Debug
-
-End Class
