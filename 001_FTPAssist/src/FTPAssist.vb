@@ -1,4 +1,3 @@
-
 Partial Public Class FTPAssist
     Public Sub Initialise(picFtp1 As PictureBox)
         ' The box's server is its place among PicFtp1 to PicFtp4, and ImageLocale(1) to (4) hold their images.
