@@ -5,7 +5,7 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Writes, once and before anything reads it, the test settings into the tests' copy of App.config:
+''' Writes, once, the test settings into the tests' copy of App.config (Tests.dll.config):
 ''' two servers on the FTP server that tests/run starts (FTP_DIR), the first ticked, and images.
 ''' </summary>
 Module Essai
