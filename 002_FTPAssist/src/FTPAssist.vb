@@ -201,10 +201,11 @@ Public Class FTPAssist
     ''' Shows the servers (names, ticks, up to NbFtp), the background and the server images.
     ''' </summary>
     Public Sub AfficheReglages()
+        Dim cases() As CheckBox = CasesFtp()
         For n As Integer = 1 To 4
-            CasesFtp(n - 1).Text = FtpNom(n)
-            CasesFtp(n - 1).Checked = (FtpActif(n) = "True")
-            CasesFtp(n - 1).Visible = n <= NbFtp
+            cases(n - 1).Text = FtpNom(n)
+            cases(n - 1).Checked = (FtpActif(n) = "True")
+            cases(n - 1).Visible = n <= NbFtp
         Next
         If ImageLocale(0) <> "" Then BackgroundImage = Image.FromFile(ImageLocale(0))
         Initialise(PicFtp1)
@@ -285,6 +286,5 @@ Public Class FTPAssist
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Close()
     End Sub
-
 
 End Class
