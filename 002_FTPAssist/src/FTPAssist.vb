@@ -25,18 +25,18 @@ Public Class FTPAssist
         request.ContentLength = fileContents.Length
 
         ' Write the files
-        Dim rs As Stream = request.GetRequestStream()
+        Using rs As Stream = request.GetRequestStream()
 
-        rs.Write(fileContents, 0, fileContents.Length)
-        ' The request stream must be closed before GetResponse so the server sees the end of the
-        ' data.
-        rs.Close()
+            rs.Write(fileContents, 0, fileContents.Length)
+            ' The request stream must be closed before GetResponse so the server sees the end of the
+            ' data.
+        End Using
 
         ' Upload the file
-        Dim response As FtpWebResponse = request.GetResponse()
-        ' GetResponse is where the server's reply arrives, so FTP failures show up there as a
-        ' WebException. Closing the response releases the connection.
-        response.Close()
+        Using response As FtpWebResponse = request.GetResponse()
+            ' GetResponse is where the server's reply arrives, so FTP failures show up there as a
+            ' WebException. Closing the response releases the connection.
+        End Using
 
     End Sub
 
