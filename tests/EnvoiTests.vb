@@ -14,6 +14,10 @@ Public Class EnvoiTests
         FtpNom(3) = "Serveur 3"
         f.CkFtp3.Checked = True
         DossierLocal(3) = Directory.CreateDirectory(Path.Combine(Dossier, "vide")).FullName
+        NbFtp = 4
+        FtpNom(4) = "Serveur 4"
+        f.CkFtp4.Checked = True
+        DossierLocal(4) = Path.Combine(Dossier, "absent")
         f.BtUpload.PerformClick()
         Assert.Equal("le plus récent", File.ReadAllText(Path.Combine(DossierFtp, "recu", "nouveau.txt")))
         Assert.False(File.Exists(Path.Combine(DossierFtp, "recu", "ancien.txt")))
@@ -22,6 +26,7 @@ Public Class EnvoiTests
         Assert.Contains("Serveur 2 : ", f.LInfo.Text)
         Assert.Contains("530", f.LInfo.Text)
         Assert.Contains("Serveur 3 : aucun fichier", f.LInfo.Text)
+        Assert.Contains("Serveur 4 : ", f.LInfo.Text)
         f.Close()
     End Sub
 

@@ -226,18 +226,18 @@ Public Class FTPAssist
         For n As Integer = 1 To NbFtp
             If Not CasesFtp(n - 1).Checked Then Continue For
             Dim recent As FileInfo = Nothing
-            For Each f As FileInfo In New DirectoryInfo(DossierLocal(n)).GetFiles()
-                If recent Is Nothing OrElse f.LastWriteTime > recent.LastWriteTime Then recent = f
-            Next
-            If recent Is Nothing Then
-                LInfo.Text &= FtpNom(n) & " : aucun fichier dans " & DossierLocal(n) & vbCrLf
-                Continue For
-            End If
             Try
+                For Each f As FileInfo In New DirectoryInfo(DossierLocal(n)).GetFiles()
+                    If recent Is Nothing OrElse f.LastWriteTime > recent.LastWriteTime Then recent = f
+                Next
+                If recent Is Nothing Then
+                    LInfo.Text &= FtpNom(n) & " : aucun fichier dans " & DossierLocal(n) & vbCrLf
+                    Continue For
+                End If
                 FtpUpload(FtpAdresse(n), FtpUser(n), Config.UncryptPassw(FtpPass(n)), If(FtpDossier(n) = "", "", FtpDossier(n) & "/") & recent.Name, recent.FullName)
                 ImageLocale(7) = recent.FullName
                 LInfo.Text &= recent.Name & " envoyé sur " & FtpNom(n) & vbCrLf
-            Catch ex As WebException
+            Catch ex As Exception
                 LInfo.Text &= FtpNom(n) & " : " & ex.Message & vbCrLf
             End Try
         Next
