@@ -49,7 +49,7 @@ Public Class FTPAssist
         Dim appSettings As AppSettingsSection = CType(config.GetSection("appSettings"), AppSettingsSection)
 
         'Personnalisation
-        appSettings.Settings("AppTransparence").Value = Tansparence
+        appSettings.Settings("AppTransparence").Value = Transparence
 
         ' ImageLocale layout: 0 is the background, 1 to 4 hold one image per server, 5 the logo, 6
         ' the crest and 7 the last image.
@@ -120,7 +120,7 @@ Public Class FTPAssist
         'Récupéraiton des infos dans le xml
         Dim reader As AppSettingsReader = New AppSettingsReader()
 
-        Tansparence = CDbl(reader.GetValue("AppTransparence", GetType(String)))
+        Transparence = CDbl(reader.GetValue("AppTransparence", GetType(String)))
 
         ' ReDim gives nine slots, 0 to 8, and drops any earlier contents.
         ReDim ImageLocale(8)
@@ -189,7 +189,7 @@ Public Class FTPAssist
 
     Private Sub FTPAssist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Initialise()
-        Opacity = 1 - Tansparence / 100
+        Opacity = 1 - Transparence / 100
         AfficheReglages()
     End Sub
 

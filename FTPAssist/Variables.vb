@@ -19,7 +19,7 @@ Module Variables
     Public ImageLocale() As String
     Public LastImage() As String
 
-    Public Tansparence As Integer
+    Public Transparence As Integer
 
     Public nomimagezoom As System.Drawing.Image
 

@@ -14,7 +14,7 @@ Public Class ReglagesTests
         Prepare()
         My.Forms.FTPAssist.Initialise()
         Assert.Equal(2, NbFtp)
-        Assert.Equal(20, Tansparence)
+        Assert.Equal(20, Transparence)
         Assert.Equal({Nothing, "Serveur 1", "Serveur 2", Nothing, Nothing}, FtpNom)
         Assert.Equal("False", FtpActif(2))
         Assert.Equal("PW12", Config.UncryptPassw(FtpPass(2)))
