@@ -1,6 +1,6 @@
 Public Class BigImage
 
     Private Sub BigImage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        BackgroundImage = nomimagezoom
+        BackgroundImage = ImageZoom
     End Sub
 End Class

@@ -271,7 +271,7 @@ Public Class FTPAssist
 
     Private Sub PicFtp_Click(sender As Object, e As EventArgs) Handles PicFtp1.Click, PicFtp2.Click, PicFtp3.Click, PicFtp4.Click
         If sender.Image Is Nothing Then Return
-        nomimagezoom = sender.Image
+        ImageZoom = sender.Image
         BigImage.ShowDialog()
     End Sub
 

@@ -21,7 +21,7 @@ Module Variables
 
     Public Transparence As Integer
 
-    Public nomimagezoom As System.Drawing.Image
+    Public ImageZoom As System.Drawing.Image
 
     Public DemarrageFtp As Boolean
 
