@@ -117,10 +117,10 @@ Public Class FTPAssist
     ''' every key read here must be present in the file.
     ''' </summary>
     Public Sub Initialise()
-        'Récupéraiton des infos dans le xml
+        'Récupération des infos dans le xml
         Dim reader As AppSettingsReader = New AppSettingsReader()
 
-        Transparence = CDbl(reader.GetValue("AppTransparence", GetType(String)))
+        Transparence = CInt(reader.GetValue("AppTransparence", GetType(String)))
 
         ' ReDim gives nine slots, 0 to 8, and drops any earlier contents.
         ReDim ImageLocale(8)
